@@ -45,7 +45,6 @@ Namespace Barcode
         Public Event OnRead(ByVal sender As Object, ByVal readerData As Global.Symbol.Barcode.ReaderData)
 
         Private Enabled As Boolean
-        Private Reader As Thread
 
         Public Property EnableScanner() As Boolean
             Get
@@ -53,9 +52,9 @@ Namespace Barcode
             End Get
             Set(ByVal value As Boolean)
                 Enabled = value
-                If Enabled AndAlso (Reader Is Nothing OrElse Not Reader.IsAlive) Then
+                If Enabled Then
                     Dim Context As SynchronizationContext = SynchronizationContext.Current
-                    Reader = New Thread(Sub() ReadLines(Context))
+                    Dim Reader As New Thread(Sub() ReadLines(Context))
                     Reader.IsBackground = True
                     Reader.Start()
                 End If
