@@ -19,7 +19,7 @@ Public Class SelectServerForm
         MoveCenter()
 
         If File.Exists(ConfigFilePath) Then
-            Dim ConfigFile As StreamReader = File.OpenText(ConfigFilePath)
+            Using ConfigFile As StreamReader = File.OpenText(ConfigFilePath)
             Dim ServerData As String = ""
             Do
                 ServerData = ConfigFile.ReadLine
@@ -32,6 +32,7 @@ Public Class SelectServerForm
                 ListBox1.Items.Add(ServerData.Split(CChar(","))(3) & "-" & ServerData.Split(CChar(","))(1))
                 ServerList.Add(ServerData)
             Loop
+            End Using
         Else
             ' Without the config file there is no server to choose, so the main form is closed
             ' too.

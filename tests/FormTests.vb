@@ -8,8 +8,11 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class FormTests
-    ' Written once: SelectServerForm leaves the file open after reading it.
     Shared Sub New()
+        WriteConfig()
+    End Sub
+
+    Shared Sub WriteConfig()
         File.WriteAllLines(Path.Combine(Path.GetDirectoryName(GetType(Form1).Assembly.Location), "ServerConfig.txt"), {"srvA,dbA,127.0.0.1,A", "srvB,dbB,127.0.0.2,B"})
     End Sub
 
@@ -18,6 +21,8 @@ Public Class FormTests
         Dim Dialog As New SelectServerForm
         Dim StayedOpen As Boolean
         AddHandler Dialog.Shown, Sub()
+                                     ' The list is read and the file let go, so it can be written again.
+                                     WriteConfig()
                                      Dialog.BtnConnect.PerformClick()
                                      StayedOpen = Dialog.Visible
                                      Dialog.ListBox1.SelectedIndex = 1
