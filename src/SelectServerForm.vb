@@ -20,18 +20,18 @@ Public Class SelectServerForm
 
         If File.Exists(ConfigFilePath) Then
             Using ConfigFile As StreamReader = File.OpenText(ConfigFilePath)
-            Dim ServerData As String = ""
-            Do
-                ServerData = ConfigFile.ReadLine
-                If ServerData Is Nothing Then
-                    Exit Do
-                End If
+                Dim ServerData As String = ""
+                Do
+                    ServerData = ConfigFile.ReadLine
+                    If ServerData Is Nothing Then
+                        Exit Do
+                    End If
 
-                ' Each line needs at least four comma-separated fields or this throws; "a,b,c,d"
-                ' shows as "d-b".
-                ListBox1.Items.Add(ServerData.Split(CChar(","))(3) & "-" & ServerData.Split(CChar(","))(1))
-                ServerList.Add(ServerData)
-            Loop
+                    ' Each line needs at least four comma-separated fields or this throws; "a,b,c,d"
+                    ' shows as "d-b".
+                    ListBox1.Items.Add(ServerData.Split(CChar(","))(3) & "-" & ServerData.Split(CChar(","))(1))
+                    ServerList.Add(ServerData)
+                Loop
             End Using
         Else
             ' Without the config file there is no server to choose, so the main form is closed
